@@ -1,0 +1,6 @@
+Imports System.Data.SqlClient
+Imports System.IO.Compression
+Partial Public Class FormAutoEntry
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -91,6 +91,13 @@ Module AutoEntryConst
     ''' The value 0 is LINE_SEND_CONTENT_None.
     ''' </summary>
     Public Const DEFAULT_LINE_SEND_CONTENT As Integer = 0
+    'LINE通知内容（RowLineNotifyDataArrayの行）
+    Public Enum ENUM_LINENOTIFY
+        NONE = LINE_SEND_CONTENT_None
+        SIMPLE = LINE_SEND_CONTENT_Simple
+        DETAIL = LINE_SEND_CONTENT_Detail
+        RESTART = LINE_SEND_CONTENT_ReStart
+    End Enum
 
     'エントリー優先時間
     Public Const DEFAULT_ENTRY_PRIORITY_STR As String = "指定なし"

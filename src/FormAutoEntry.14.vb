@@ -11,24 +11,6 @@ Imports System.Globalization
 Partial Public Class FormAutoEntry
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lWinCount As System.Windows.Forms.Label
-    Friend WithEvents lWinRateShow As System.Windows.Forms.Label
-    Friend WithEvents lLoseCount As System.Windows.Forms.Label
-    Friend WithEvents lBalanceShow As System.Windows.Forms.Label
-    Friend WithEvents dgvAutoEntryInfo As System.Windows.Forms.DataGridView
-
-    'メンバー変数定義
-    Private Const ToolVersion As String = "1.00"
-
-    '取引履歴の「終了時間」の列番号を定義
-    Private Const OpeHoursTEndColumNo As Integer = 13
-
-    'コンフィグファイル名
-    Private ConfigFileName As String
-
-    'パラメーターをリセットしたかどうか
-    Private IsPramReset As Boolean
-
 #Region "パラメーター関連"
     Private Sub btnParamRead_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnParamRead.Click
         '事前にメッセージボックスで確認
@@ -450,6 +432,46 @@ Namespace My
                     End If
 #End If
                 Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://trade.highlow.com/")> _
+        Public ReadOnly Property HighLowLoginUrl() As String
+            Get
+                Return CType(Me("HighLowLoginUrl"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://demotrade.highlow.com/")> _
+        Public ReadOnly Property HighLowDemoUrl() As String
+            Get
+                Return CType(Me("HighLowDemoUrl"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://notify-api.line.me/api/notify")> _
+        Public ReadOnly Property LineNotifyUrl() As String
+            Get
+                Return CType(Me("LineNotifyUrl"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://downloads.example/wp-content/uploads/freeDL/AutoEntry_EXE/version.txt")> _
+        Public ReadOnly Property VersionCheckUrl() As String
+            Get
+                Return CType(Me("VersionCheckUrl"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public ReadOnly Property ChromeArguments() As String
+            Get
+                Return CType(Me("ChromeArguments"), String)
             End Get
         End Property
     End Class

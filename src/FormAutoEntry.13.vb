@@ -405,8 +405,8 @@ Partial Public Class FormAutoEntry
                     info.Append(",")
                 ElseIf cCnt = 9 Or cCnt = 10 Then
                     ' Amount columns 9 and 10 have their commas removed so they do not split into
-                    ' extra fields.
-                    info.Append(Me.dgvAutoEntryInfo.Rows.Item(rCnt).Cells(cCnt).Value.Replace(",", "") & ",")
+                    ' extra fields, and their "\" prefix so the import sees a number.
+                    info.Append(Me.dgvAutoEntryInfo.Rows.Item(rCnt).Cells(cCnt).Value.Replace(",", "").Replace("\", "") & ",")
                 Else
                     info.Append(Me.dgvAutoEntryInfo.Rows.Item(rCnt).Cells(cCnt).Value & ",")
                 End If

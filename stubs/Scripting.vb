@@ -21,12 +21,18 @@ Namespace Scripting
             End If
             Select Case IOMode
                 Case IOMode.ForReading
-                    Return New TextStream(New StreamReader(FileName, System.Text.Encoding.Default))
+                    Return New TextStream(New StreamReader(FileName, AnsiEncoding()))
                 Case IOMode.ForAppending
-                    Return New TextStream(New StreamWriter(FileName, True, System.Text.Encoding.Default))
+                    Return New TextStream(New StreamWriter(FileName, True, AnsiEncoding()))
                 Case Else
-                    Return New TextStream(New StreamWriter(FileName, False, System.Text.Encoding.Default))
+                    Return New TextStream(New StreamWriter(FileName, False, AnsiEncoding()))
             End Select
+        End Function
+
+        ' このPCの既定の文字コード（UTF-8 の場合は BOM を付けない）
+        Private Shared Function AnsiEncoding() As System.Text.Encoding
+            Dim enc As System.Text.Encoding = System.Text.Encoding.Default
+            Return If(enc.CodePage = 65001, New System.Text.UTF8Encoding(False), enc)
         End Function
 
     End Class

@@ -163,6 +163,7 @@ Module Program
                     Send(ctx, LoginPage("ログインできませんでした。ID またはパスワードが正しくありません。"))
                 Else
                     NewSession(ctx, "real:" & Value(form, "userId"), False)
+                    Console.WriteLine("LOGIN " & Value(form, "userId"))
                 End If
             Case "GET /demo"
                 Send(ctx, Page("<form method=""post"" action=""/demo""><button id=""demoStart"" type=""submit"">デモ取引を始める</button></form>"))
@@ -185,6 +186,7 @@ Module Program
                         ctx.Response.Redirect("/trade")
                     Case "POST /order"
                         s.Result = Order(s, form)
+                        Console.WriteLine("ORDER " & String.Join(" ", {"kind", "duration", "round", "asset", "direction", "amount"}.Select(Function(k) Value(form, k))) & " -> " & If(s.Result.Contains("class=""ok"""), "OK", "NG"))
                         Send(ctx, TradePage(s))
                     Case Else
                         ctx.Response.StatusCode = 404

@@ -16,6 +16,9 @@ Public Class ChromeHighLowOpe
     ' 使用期限の書式
     Private Const EXPIRY_DATE_FORMAT As String = "yyyy/MM/dd"
 
+    ' 画面表示の待ち時間（秒）
+    Private Const PAGE_WAIT_SECONDS As Integer = 10
+
     ' MT4連携ファイル（MQL4フォルダの Files 配下）
     Private Const SIGNAL_FILE_NAME As String = "\Files\mi_Highlow_AutoentryEXE.csv"
 
@@ -191,6 +194,13 @@ Public Class ChromeHighLowOpe
     ''' <returns>エラー文言（取引画面が表示されている場合 ""）</returns>
     Public Function HighLowMonitorPre() As String
         Try
+            'ログイン後の画面（取引画面またはログインエラー）の表示を待つ
+            Try
+                Dim wait As New WebDriverWait(driver, TimeSpan.FromSeconds(PAGE_WAIT_SECONDS))
+                wait.Until(Function(d) d.FindElements(By.CssSelector("#tradePanel, #loginError")).Count > 0)
+            Catch ex As WebDriverTimeoutException
+                ' 表示されない場合は下でエラーにする
+            End Try
             If Not isTradePage() Then
                 Dim loginError = driver.FindElements(By.Id("loginError"))
                 If loginError.Count > 0 Then

@@ -616,10 +616,12 @@ Public Class ChromeHighLowOpe
         End Try
     End Function
 
+    ''' <summary>画面が切り替わり、要素が古くなったか</summary>
     Private Function isStale(ByVal element As IWebElement) As Boolean
         Try
             Return element.Enabled AndAlso False
-        Catch ex As StaleElementReferenceException
+        Catch ex As WebDriverException
+            ' 切替え中は StaleElementReference 以外のエラー（要素が文書にない）になる場合がある
             Return True
         End Try
     End Function

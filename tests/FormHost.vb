@@ -13,7 +13,7 @@ Public Module FormHost
 
     Public Function Run(Of T)(ByVal action As Func(Of FormAutoEntry, T)) As T
         If form Is Nothing Then Start()
-        Return CType(form.Invoke(Function() WithMessageCloser(action)), T)
+        Return CType(form.Invoke(action, form), T)
     End Function
 
     Public Sub [Do](ByVal action As Action(Of FormAutoEntry))
@@ -23,27 +23,21 @@ Public Module FormHost
             End Function)
     End Sub
 
-    Private Function WithMessageCloser(Of T)(ByVal action As Func(Of FormAutoEntry, T)) As T
-        Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If f IsNot form AndAlso f.Modal Then
-                                            Messages.Add(f.Text & ":" & MessageText(f))
-                                            f.DialogResult = DialogResult.OK
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            Return action(form)
-        Finally
-            closer.Dispose()
-        End Try
-    End Function
+    ' UIスレッドで常に動き、開いたダイアログを閉じる（OK）
+    Private Sub CloseDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f IsNot form AndAlso f.Modal Then
+                SyncLock Messages
+                    Messages.Add(f.Text & ":" & MessageText(f))
+                End SyncLock
+                f.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
 
     Private Function MessageText(ByVal f As Form) As String
         Dim fld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Return If(fld Is Nothing, "", CStr(fld.GetValue(f)))
+        Return If(fld Is Nothing, f.GetType().Name & " " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)), CStr(fld.GetValue(f)))
     End Function
 
     Private Sub Start()
@@ -56,6 +50,9 @@ Public Module FormHost
         Dim ready As New ManualResetEvent(False)
         Dim ui As New Thread(Sub()
                                  form = DefaultInstance()
+                                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                 AddHandler closer.Tick, AddressOf CloseDialogs
+                                 closer.Start()
                                  AddHandler form.Shown, Sub() ready.Set()
                                  Application.Run(form)
                              End Sub)
@@ -150,7 +147,11 @@ Public Module TestSupport
 
     ' 自動エントリーのテストの共通設定（リアル口座はログインIDごとに別の口座）
     Public Sub Baseline(ByVal f As FormAutoEntry, ByVal userId As String)
+        ' 前のテストが途中で失敗した場合の後始末
+        If GetPrivate(f, "HighLowOpe") IsNot Nothing Then StopRun(f)
         Directory.CreateDirectory(Path.Combine(MqlDir, "Files"))
+        IO.File.Delete(Path.Combine(MqlDir, "Files", "mi_Highlow_AutoentryEXE.csv"))
+        FormHost.Messages.Clear()
         f.rbLoginReal.Checked = True
         f.tbHighlowUserId.Text = userId
         f.tbHighlowPassword.Text = "pass"
@@ -252,7 +253,7 @@ Public Module TestSupport
             If FormHost.Run(condition) Then Return True
             Threading.Thread.Sleep(200)
         Loop While Date.Now < limit
-        Return False
+        Throw New Xunit.Sdk.XunitException("待ち時間切れ 処理状況：" & FormHost.Run(Function(f) f.tbProcessStatus.Text) & " メッセージ：" & String.Join(" / ", FormHost.Messages))
     End Function
 
     ' 新しいフォーム（既定のインスタンスではない）を指定フォルダで開く

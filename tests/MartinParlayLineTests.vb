@@ -8,10 +8,27 @@ Public Class MartinParlayLineTests
     Private Const Pair1 As String = "s,USDJPY,HIGH,1"
     Private Const Pair2 As String = "s,USDJPY,LOW,1"
 
-    ' 最初の2行（HIGH/LOW の組）の判定を待ち、負け（勝ち）の行番号を返す
-    Private Function WaitPair(ByVal result As String) As Integer
-        Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count >= 2 AndAlso Enumerable.Range(0, 2).All(Function(r) Cell(f, r, TransView_TransInfo) = "勝ち" OrElse Cell(f, r, TransView_TransInfo) = "負け"), 40))
-        Return FormHost.Run(Function(f) If(Cell(f, 0, TransView_TransInfo) = result, 0, 1))
+    ' 自動エントリーを始めて HIGH/LOW の組を入り、勝ちと負けに分かれるまでやり直す（result の行番号を返す）
+    Private Function StartPair(ByVal userId As String, ByVal setup As Action(Of FormAutoEntry), ByVal result As String) As Integer
+        For attempt As Integer = 1 To 5
+            FormHost.Do(Sub(f)
+                            Baseline(f, userId & "-" & attempt)
+                            setup(f)
+                            StartRun(f)
+                        End Sub)
+            Signal(Pair1, Pair2)
+            Dim infos() As String = WaitPair()
+            If infos.Contains("勝ち") AndAlso infos.Contains("負け") Then Return Array.IndexOf(infos, result)
+            FormHost.Do(AddressOf StopRun)
+        Next
+        Throw New Xunit.Sdk.XunitException("HIGH/LOW の組が勝ちと負けに分かれない")
+    End Function
+
+    ' 最初の2行（HIGH/LOW の組）の判定を待つ
+    Private Function WaitPair() As String()
+        Dim judged = Function(f As FormAutoEntry) Enumerable.Range(0, 2).Select(Function(r) Cell(f, r, TransView_TransInfo)).ToArray()
+        Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count >= 2 AndAlso judged(f).All(Function(i) i = "勝ち" OrElse i = "負け"), 40))
+        Return FormHost.Run(judged)
     End Function
 
     Private Sub AssertChained(ByVal f As FormAutoEntry, ByVal row As Integer, ByVal prevRow As Integer, ByVal martin As String, ByVal parlay As String, ByVal money As String, ByVal symbol As String)
@@ -21,13 +38,7 @@ Public Class MartinParlayLineTests
 
     <Fact>
     Public Sub Martin_NextBar_EntersAtOnceForMoneyTimesCountTimesRate_StopsAtCount()
-        FormHost.Do(Sub(f)
-                        Baseline(f, "martin-next")
-                        f.tbMartinCount.Text = "1"
-                        StartRun(f)
-                    End Sub)
-        Signal(Pair1, Pair2)
-        Dim lost As Integer = WaitPair("負け")
+        Dim lost As Integer = StartPair("martin-next", Sub(f) f.tbMartinCount.Text = "1", "負け")
         Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count = 3 AndAlso Cell(f, 2, TransView_TransInfo) = "判定待ち", 10))
         FormHost.Do(Sub(f)
                         AssertChained(f, 2, lost, "1", "0", "\2,000", "USD/JPY")
@@ -42,15 +53,11 @@ Public Class MartinParlayLineTests
     <Fact>
     Public Sub Martin_NextSignSameSymbolWaitsForThatSymbol_AllSymbolsTakesAny()
         For Each timing As Integer In {MARTIN_KIND_NEXTSIGN_ONE, MARTIN_KIND_NEXTSIGN_ALL}
-            FormHost.Do(Sub(f)
-                            Baseline(f, "martin-sign-" & timing)
-                            f.tbMartinCount.Text = "2"
-                            f.tbMartinMagnification.Text = "1.5"
-                            f.cmbMartinTiming.SelectedIndex = timing
-                            StartRun(f)
-                        End Sub)
-            Signal(Pair1, Pair2)
-            Dim lost As Integer = WaitPair("負け")
+            Dim lost As Integer = StartPair("martin-sign-" & timing, Sub(f)
+                                                                         f.tbMartinCount.Text = "2"
+                                                                         f.tbMartinMagnification.Text = "1.5"
+                                                                         f.cmbMartinTiming.SelectedIndex = timing
+                                                                     End Sub, "負け")
             Threading.Thread.Sleep(1500)
             Assert.Equal(2, RowCount())
             Signal("s,EURUSD,HIGH,1")
@@ -70,20 +77,27 @@ Public Class MartinParlayLineTests
     <Fact>
     Public Sub Martin_PriorityDecidesWhetherNextBarOrNewSignalTakesTheLastRoom()
         For Each priority As Boolean In {True, False}
+            ' 判定とサインが同じ回の処理に入るよう、タイマーを止めて判定時刻を過ぎるまで待つ（負けが無ければやり直す）
             Dim ope As ChromeHighLowOpe = Nothing
-            FormHost.Do(Sub(f)
-                            Baseline(f, "martin-priority-" & priority)
-                            f.tbMartinCount.Text = "1"
-                            f.rbMartinPriority_ON.Checked = priority
-                            f.rbMartinPriority_OFF.Checked = Not priority
-                            f.tbJudgeMaxEntry.Text = "2"
-                            ope = StartRun(f)
-                        End Sub)
-            Signal(Pair1, Pair2)
-            Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count = 2 AndAlso Cell(f, 1, TransView_TransInfo) = "判定待ち", 20))
-            ' 判定とサインが同じ回の処理に入るよう、タイマーを止めて判定時刻を過ぎるまで待つ
-            FormHost.Do(Sub(f) EntryTimer(f).Stop())
-            Threading.Thread.Sleep(17000)
+            For attempt As Integer = 1 To 5
+                FormHost.Do(Sub(f)
+                                Baseline(f, "martin-priority-" & priority & attempt)
+                                f.tbMartinCount.Text = "1"
+                                f.rbMartinPriority_ON.Checked = priority
+                                f.rbMartinPriority_OFF.Checked = Not priority
+                                f.tbJudgeMaxEntry.Text = "2"
+                                ope = StartRun(f)
+                            End Sub)
+                Signal(Pair1, Pair2)
+                Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count = 2 AndAlso Cell(f, 1, TransView_TransInfo) = "判定待ち", 20))
+                FormHost.Do(Sub(f) EntryTimer(f).Stop())
+                Threading.Thread.Sleep(17000)
+                If FormHost.Run(Function(f)
+                                    Browser(ope).Navigate().Refresh()
+                                    Return Enumerable.Range(0, 2).Any(Function(r) Browser(ope).FindElement(By.CssSelector("#history tr[data-trade-no='" & Cell(f, r, TransView_TransNo) & "'] .status")).Text = "負け")
+                                End Function) Then Exit For
+                FormHost.Do(AddressOf StopRun)
+            Next
             FormHost.Do(Sub(f)
                             f.tbJudgeMaxEntry.Text = "1"
                             Assert.Equal("", ope.HighLowMonitorPre())
@@ -103,14 +117,7 @@ Public Class MartinParlayLineTests
 
     <Fact>
     Public Sub Parlay_AfterWinNextSignalOfSameSymbol_UpToCount_AllSymbolsTakesAny()
-        FormHost.Do(Sub(f)
-                        Baseline(f, "parlay-same")
-                        f.tbParlayCount.Text = "1"
-                        f.tbParlayMagnification.Text = "1.8"
-                        StartRun(f)
-                    End Sub)
-        Signal(Pair1, Pair2)
-        Dim won As Integer = WaitPair("勝ち")
+        Dim won As Integer = StartPair("parlay-same", Sub(f) f.tbParlayCount.Text = "1", "勝ち")
         Signal("s,EURUSD,HIGH,1")
         Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count = 3 AndAlso Cell(f, 2, TransView_TransInfo) <> "", 20))
         Signal("s,USDJPY,HIGH,1")
@@ -126,15 +133,12 @@ Public Class MartinParlayLineTests
         FormHost.Do(Sub(f)
                         Assert.Equal("0", Cell(f, 4, TransView_ParlayCount))
                         StopRun(f)
-
-                        Baseline(f, "parlay-all")
-                        f.tbParlayCount.Text = "3"
-                        f.tbParlayMagnification.Text = "1.0"
-                        f.cmbParlayTiming.SelectedIndex = 1
-                        StartRun(f)
                     End Sub)
-        Signal(Pair1, Pair2)
-        won = WaitPair("勝ち")
+        won = StartPair("parlay-all", Sub(f)
+                                          f.tbParlayCount.Text = "3"
+                                          f.tbParlayMagnification.Text = "1.0"
+                                          f.cmbParlayTiming.SelectedIndex = 1
+                                      End Sub, "勝ち")
         Signal("s,GOLD,LOW,1")
         Assert.True(WaitUntil(Function(f) f.dgvAutoEntryInfo.Rows.Count = 3 AndAlso Cell(f, 2, TransView_TransInfo) <> "", 20))
         FormHost.Do(Sub(f)
@@ -157,7 +161,7 @@ Public Class MartinParlayLineTests
                             ope = StartRun(f)
                         End Sub)
             Signal(Pair1, Pair2)
-            WaitPair("勝ち")
+            WaitPair()
             Assert.True(WaitUntil(Function(f) File.Exists(log) AndAlso Split(File.ReadAllText(log), "----").Length = 3, 10))
             Dim simple As String = File.ReadAllText(log)
             Assert.Contains("No：0001" & vbLf & "通貨ペア：USD/JPY" & vbLf & "H/L：HIGH" & vbLf & "取引情報：", simple)

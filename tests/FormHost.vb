@@ -93,11 +93,6 @@ Public Module TestSupport
         settings(name) = value
     End Sub
 
-    Public Function GetSetting(ByVal name As String) As String
-        Dim settingsType As Type = GetType(FormAutoEntry).Assembly.GetType("WindowsApplication1.My.MySettings")
-        Return CStr(CType(settingsType.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)(name))
-    End Function
-
     ' 指定の引数でスタンドインをもう一つ起動する（出力は Output に溜まる。終わったら Kill する）
     Public Class StandIn
         Public ReadOnly Output As New List(Of String)

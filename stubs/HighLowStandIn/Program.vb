@@ -24,7 +24,7 @@ Module Program
     End Class
 
     ' 口座（リアル口座はログインIDごと、デモ口座は開くたびに新しい口座）
-    Private Class Session
+    Private Class Account
         Public Demo As Boolean
         Public Balance As Long
         Public ChartShown As Boolean = True
@@ -35,7 +35,7 @@ Module Program
 
     ' ログインセッション
     Private Class Login
-        Public Account As Session
+        Public Account As Account
         Public Expires As Date = Date.MaxValue
     End Class
 
@@ -49,7 +49,7 @@ Module Program
     Private ReadOnly Rnd As New Random()
     Private ReadOnly Rates As New Dictionary(Of String, List(Of Double))
     Private ReadOnly Sessions As New Dictionary(Of String, Login)
-    Private ReadOnly Accounts As New Dictionary(Of String, Session)
+    Private ReadOnly Accounts As New Dictionary(Of String, Account)
     Private nextTradeNo As Integer = 100001
     Private version As String = "1.00"
     Private sessionSeconds As Integer = 0
@@ -120,7 +120,7 @@ Module Program
                 hist.Add(Math.Round(r * (1 + (Rnd.NextDouble() - 0.5) * 0.0006), Digits(r)))
                 If hist.Count > 60 Then hist.RemoveAt(0)
             Next
-            For Each s As Session In Accounts.Values
+            For Each s As Account In Accounts.Values
                 For Each t As Trade In s.Trades.Where(Function(x) x.Status = "判定待ち" AndAlso x.EndTime <= SiteNow)
                     t.Judge = Rate(t.Asset)
                     Dim margin As Double = If(t.Kind.EndsWith("スプレッド"), Spread(t.Asset), 0)
@@ -141,7 +141,7 @@ Module Program
         Dim req As HttpListenerRequest = ctx.Request
         Dim form As Dictionary(Of String, String) = ReadForm(req)
         Dim sid As String = If(req.Cookies("sid") Is Nothing, "", req.Cookies("sid").Value)
-        Dim s As Session = Nothing
+        Dim s As Account = Nothing
         Dim lg As Login = Nothing
         If Sessions.TryGetValue(sid, lg) Then
             If lg.Expires < Date.Now Then
@@ -197,7 +197,7 @@ Module Program
     Private Sub NewSession(ByVal ctx As HttpListenerContext, ByVal accountId As String, ByVal demo As Boolean)
         Dim sid As String = Guid.NewGuid().ToString("N")
         If Not Accounts.ContainsKey(accountId) Then
-            Accounts(accountId) = New Session With {.Demo = demo, .Balance = If(demo, 1000000, 500000)}
+            Accounts(accountId) = New Account With {.Demo = demo, .Balance = If(demo, 1000000, 500000)}
         End If
         Dim lg As New Login With {.Account = Accounts(accountId)}
         If sessionSeconds > 0 Then lg.Expires = Date.Now.AddSeconds(sessionSeconds)
@@ -222,7 +222,7 @@ Module Program
     End Sub
 
     ''' <summary>注文を処理し、結果のHTMLを返す</summary>
-    Private Function Order(ByVal s As Session, ByVal form As Dictionary(Of String, String)) As String
+    Private Function Order(ByVal s As Account, ByVal form As Dictionary(Of String, String)) As String
         Dim kind As String = Value(form, "kind")
         Dim duration As String = Value(form, "duration")
         Dim asset As String = Value(form, "asset")
@@ -287,7 +287,7 @@ Module Program
                     "<button id=""loginBtn"" type=""submit"">ログイン</button></form>")
     End Function
 
-    Private Function TradePage(ByVal s As Session) As String
+    Private Function TradePage(ByVal s As Account) As String
         Dim sb As New StringBuilder()
         sb.Append("<div id=""tradePanel""><p><span id=""accountKind"">" & If(s.Demo, "デモ口座", "リアル口座") & "</span> 残高 ¥<span id=""balance"">" & s.Balance.ToString("N0") & "</span> <a id=""logout"" href=""/logout"">ログアウト</a></p>")
         sb.Append("<form method=""post"" action=""/order"">")

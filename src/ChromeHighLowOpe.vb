@@ -273,6 +273,7 @@ Public Class ChromeHighLowOpe
             If Not isTradePage() Then
                 Return restartEnd()
             End If
+            accountBalance = readBalance()
 
             '2. 取引結果の取得
             If getHistory Then
@@ -280,7 +281,6 @@ Public Class ChromeHighLowOpe
             End If
 
             '3. エントリー停止金額
-            accountBalance = readBalance()
             If (stopMinMoney <> "" AndAlso accountBalance <= toLong(stopMinMoney)) _
                 OrElse (stopMaxMoney <> "" AndAlso accountBalance >= toLong(stopMaxMoney)) Then
                 Return SUCCESS_END
@@ -335,7 +335,6 @@ Public Class ChromeHighLowOpe
                 Case ENUM_LINENOTIFY.SIMPLE
                     sendLineNotify(rowText(entry.Row, TransView_No, TransView_Symbol, TransView_EntryDir, TransView_TransInfo))
                 Case ENUM_LINENOTIFY.DETAIL
-                    accountBalance = readBalance()
                     sendLineNotify(rowText(entry.Row, TransView_No, TransView_Symbol, TransView_EntryTime, TransView_Spread, TransView_EntryDir,
                                            TransView_PurchasePrice, TransView_JudgePrice, TransView_EntryMoney, TransView_Payout, TransView_TransInfo) &
                                    vbLf & winRateAndBalance())

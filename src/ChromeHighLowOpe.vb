@@ -612,6 +612,9 @@ Public Class ChromeHighLowOpe
             Return If(result.GetAttribute("class") = "ok", result, Nothing)
         Catch ex As WebDriverTimeoutException
             Return Nothing
+        Catch ex As NoSuchElementException
+            ' 注文画面が無い（セッション切れ等）場合は約定していない。次の回で再起動する
+            Return Nothing
         End Try
     End Function
 

@@ -162,6 +162,7 @@ Public Class ChromeHighLowOpe
         FormAutoEntry.cbMartinExe.Checked = False
         FormAutoEntry.cbParleyExe.Checked = False
         FormAutoEntry.cbLineNotifyExe.Checked = False
+        FormAutoEntry.lEntryMoneyExe.Text = ""
     End Sub
 
 #End Region
@@ -231,6 +232,7 @@ Public Class ChromeHighLowOpe
         FormAutoEntry.cbMartinExe.Checked = martinCount > 0
         FormAutoEntry.cbParleyExe.Checked = parlayCount > 0
         FormAutoEntry.cbLineNotifyExe.Checked = lineNotifyContent <> ENUM_LINENOTIFY.NONE
+        FormAutoEntry.lEntryMoneyExe.Text = "\" & kanmaFormat(entryMoney.ToString())
 
         entryCountSinceStart = 0
         Return ""

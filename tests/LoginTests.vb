@@ -87,6 +87,7 @@ Public Class LoginTests
                         f.tbRetryCount.Text = "2"
                         f.tbMartinCount.Text = "3"
                         f.cmbLineNotifyContent.SelectedIndex = 1
+                        f.tbEntryMoney.Text = "2,500"
                         Dim ope As New ChromeHighLowOpe()
                         Assert.True(ope.CreateDriver())
                         Try
@@ -95,6 +96,7 @@ Public Class LoginTests
                             Assert.Equal("デモ口座", f.lAccountKind.Text)
                             Assert.True(Browser(ope).FindElement(By.Id("chart")).Displayed)
                             Assert.Equal({True, True, False, True}, {f.cbRetryExe.Checked, f.cbMartinExe.Checked, f.cbParleyExe.Checked, f.cbLineNotifyExe.Checked})
+                            Assert.Equal("\2,500", f.lEntryMoneyExe.Text)
 
                             f.rbChartShow_OFF.Checked = True
                             f.tbParlayCount.Text = "1"
@@ -104,6 +106,7 @@ Public Class LoginTests
                             Assert.Equal({False, True, True, True}, {f.cbRetryExe.Checked, f.cbMartinExe.Checked, f.cbParleyExe.Checked, f.cbLineNotifyExe.Checked})
                             ope.HighLowOpe_End()
                             Assert.False(f.cbMartinExe.Checked Or f.cbParleyExe.Checked Or f.cbLineNotifyExe.Checked)
+                            Assert.Equal("", f.lEntryMoneyExe.Text)
                         Finally
                             ope.CloseDriver()
                         End Try

@@ -17,9 +17,10 @@ Public Class ChromeDriverUpdate
         End If
 
 
-        ' A download happens only when the full version strings differ exactly. If the driver file
-        ' is missing, Wversion is "", so any found Chrome version triggers a download.
-        If WversionC = Wversion Then    'PCにあるものが最新の場合
+        ' A download happens only when a Chrome version is found and the full version strings differ
+        ' exactly. If the driver file is missing, Wversion is "", so any found Chrome version
+        ' triggers a download. With no Chrome version found, the driver stays as it is.
+        If WversionC = "" OrElse WversionC = Wversion Then    'PCにあるものが最新の場合
             Return True
         End If
 
@@ -146,7 +147,7 @@ Public Class ChromeDriverUpdate
             For Each subKey As String In subKeys
                 Dim name As Object = chromeKey.OpenSubKey(subKey).GetValue("name")
                 Dim isChrome As Boolean = False
-                If (Not IsDBNull(name)) Then
+                If (name IsNot Nothing AndAlso Not IsDBNull(name)) Then
                     isChrome = name.ToString().Equals("Google Chrome", StringComparison.InvariantCultureIgnoreCase)
                 End If
                 If (isChrome) Then

@@ -103,7 +103,9 @@ Partial Public Class FormAutoEntry
 
         ' *** 操作オブジェクトがなければ、自動エントリーツールを強制終了する。
         If HighLowOpe Is Nothing Then
-            ' Every tick depends on HighLowOpe, so without it the run cannot continue.
+            ' Every tick depends on HighLowOpe, so without it the run cannot continue. The timer is
+            ' stopped first so that no further tick shows the message again.
+            HighLowEntryTimer.Stop()
             MessageBox.Show("致命的な内部不整合エラー：自動エントリーツールを強制終了します", "AutoEntry Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             endAutoEntry()
             Exit Sub

@@ -125,6 +125,9 @@ Partial Public Class FormAutoEntry
         Dim rectan As RectangleF = New RectangleF(e.Bounds.X, e.Bounds.Y + 6, e.Bounds.Width, e.Bounds.Height)
         sf.Alignment = StringAlignment.Center
         e.Graphics.DrawString(tabControlAutoEntry.TabPages.Item(e.Index).Text, tabControlAutoEntry.Font, foreBrush, rectan, sf)
+        sf.Dispose()
+        backBrush.Dispose()
+        foreBrush.Dispose()
     End Sub
 
     ''' <summary>タブ切替時のボタン有効・無効制御</summary>

@@ -42,8 +42,8 @@ Partial Public Class FormAutoEntry
             Return False
         End Try
 
-        ' The required-field check runs before the numeric checks below. This means CDbl on
-        ' tbMartinCount sees non-empty text whenever that box is enabled.
+        ' The required-field check runs before the numeric checks below. It skips a disabled
+        ' tbMartinCount, so an empty one counts as 0 there.
         Dim chkStr As String = Me.checkRequiredParam()
         If chkStr <> "" Then
             MessageBox.Show("以下のパラメータが入力（空白）されておりません。入力を確認後、再度、起動ボタンを押下してください" & vbCrLf & chkStr, "AutoEntry Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -57,7 +57,7 @@ Partial Public Class FormAutoEntry
         End If
 
         ' A martingale count above zero depends on trade history, so history retrieval must be on.
-        If CDbl(Me.tbMartinCount.Text) > 0 And Me.rbGetHistory_OFF.Checked = True Then
+        If Val(Me.tbMartinCount.Text) > 0 And Me.rbGetHistory_OFF.Checked = True Then
             MessageBox.Show("マーチン回数を指定する場合、取引履歴の取得を「TRUE」にする必要があります。", "AutoEntry Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
@@ -510,12 +510,13 @@ Partial Public Class FormAutoEntry
             Return ""
         End If
 
+        Dim _fStream As Scripting.TextStream = Nothing
         Try
             'FileSystemObjectオブジェクトを生成            
             objFSO = CreateObject("Scripting.FileSystemObject")
 
             'ファイルを開く()
-            Dim _fStream As Scripting.TextStream = objFSO.OpenTextFile(filePath, Scripting.IOMode.ForReading, False)
+            _fStream = objFSO.OpenTextFile(filePath, Scripting.IOMode.ForReading, False)
 
             '全ての文字列を読み込み
             returnStr = _fStream.ReadAll()
@@ -524,6 +525,7 @@ Partial Public Class FormAutoEntry
             objFSO = Nothing
 
         Catch ex As Exception
+            If _fStream IsNot Nothing Then _fStream.Close()
             Return ""
         End Try
         Return returnStr

@@ -293,6 +293,11 @@ Public Class FormTests
                                                              f.tbMartinCount.Text = "2"
                                                              f.rbGetHistory_OFF.Checked = True
                                                          End Sub))
+                        Assert.Equal("OK", check(Sub()
+                                                    f.tbMartinCount.Enabled = False
+                                                    f.tbMartinCount.Text = ""
+                                                End Sub))
+                        f.tbMartinCount.Enabled = True
                         Assert.Contains("LINE通知", check(Sub()
                                                             f.cmbLineNotifyContent.SelectedIndex = 1
                                                             f.tbLineNotifyToken.Text = "token"

@@ -41,7 +41,23 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub CreateDriver_HeadlessWhenNotShown_CloseDriverEndsIt()
+    Public Sub CreateDriver_KeepsDriverWhenChromeVersionUnknown_HeadlessWhenNotShown_CloseDriverEndsIt()
+        ' Chrome の版が分からない（name の無いクライアントキーだけがある）まま、版を答えるドライバーファイルがある
+        Dim clientKey As String = "Software\Google\Update\Clients\{autoentry-test}"
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey(clientKey).SetValue("pv", "1.0.0.0")
+        Dim oldDriver As String = Path.Combine(FormHost.WorkDir, "chromedriver.exe")
+        Directory.CreateDirectory(FormHost.WorkDir)
+        File.WriteAllText(oldDriver, "#!/bin/sh" & vbLf & "echo 'ChromeDriver 114.0.5735.90 (x)'" & vbLf)
+        Process.Start("chmod", "+x " & oldDriver).WaitForExit()
+        Try
+            CreateDriverHeadlessWhenNotShown()
+        Finally
+            File.Delete(oldDriver)
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKey(clientKey)
+        End Try
+    End Sub
+
+    Private Sub CreateDriverHeadlessWhenNotShown()
         FormHost.Do(Sub(f)
                         For Each show As Boolean In {False, True}
                             f.rblHighlowShow_ON.Checked = show

@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Net
 Imports OpenQA.Selenium
 Imports OpenQA.Selenium.Chrome
-Imports OpenQA.Selenium.PhantomJS
 Imports OpenQA.Selenium.Support.UI
 Imports OpenQA.Selenium.Remote
 Imports System.IO.Compression

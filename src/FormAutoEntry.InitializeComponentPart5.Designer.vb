@@ -4,7 +4,6 @@ Option Explicit On
 Imports Microsoft.Win32
 Imports System.Net.Mail
 Imports System.IO.Compression
-Imports Selenium
 Imports System.Data.OleDb
 Imports System.Windows.Forms
 Imports System.Data.SqlClient

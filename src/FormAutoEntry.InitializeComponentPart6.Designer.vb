@@ -1,5 +1,4 @@
 Imports OpenQA.Selenium
-Imports OpenQA.Selenium.PhantomJS
 Imports OpenQA.Selenium.Support.UI
 Imports System
 Imports System.Drawing

@@ -1,4 +1,3 @@
-Imports Selenium
 Imports System.Xml.XPath
 
 Partial Public Class FormAutoEntry

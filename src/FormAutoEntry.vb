@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Imports System.Security.Cryptography
 
 Imports OpenQA.Selenium
-Imports OpenQA.Selenium.PhantomJS
 
 Imports OpenQA.Selenium.Support.UI
 

@@ -8,28 +8,28 @@ Public Class ChromeDriverUpdate
     End Sub
     Public Function UpdateExe() As Boolean
 
-        Dim WversionC As String = getChromeVersion()    'Chromeのバージョンを調べる
-        Dim Wversion As String
+        Dim chromeVersion As String = getChromeVersion()    'Chromeのバージョンを調べる
+        Dim driverVersion As String
         If System.IO.File.Exists(System.Environment.CurrentDirectory & "\chromedriver.exe") Then
-            Wversion = runCmd(DriverName, "-v")    'chromedriverのバージョンを調べる
+            driverVersion = runCmd(DriverName, "-v")    'chromedriverのバージョンを調べる
         Else
-            Wversion = ""
+            driverVersion = ""
         End If
 
 
         ' A download happens only when a Chrome version is found and the full version strings differ
-        ' exactly. If the driver file is missing, Wversion is "", so any found Chrome version
+        ' exactly. If the driver file is missing, driverVersion is "", so any found Chrome version
         ' triggers a download. With no Chrome version found, the driver stays as it is.
-        If WversionC = "" OrElse WversionC = Wversion Then    'PCにあるものが最新の場合
+        If chromeVersion = "" OrElse chromeVersion = driverVersion Then    'PCにあるものが最新の場合
             Return True
         End If
 
-        WversionC = requestWebDriverVersion(WversionC)    'chromedriverに対応するバージョンで最新のものを調べる
-        If WversionC = "" Then  '調べ方もわからなかったら
+        chromeVersion = requestWebDriverVersion(chromeVersion)    'chromedriverに対応するバージョンで最新のものを調べる
+        If chromeVersion = "" Then  '調べ方もわからなかったら
             Return False
         End If
 
-        If downloadChromeDriver(WversionC) = False Then
+        If downloadChromeDriver(chromeVersion) = False Then
             Return False
         End If
         Return True
@@ -38,7 +38,7 @@ Public Class ChromeDriverUpdate
 
     Private Function downloadChromeDriver(ChromeVer As String) As Boolean
         Dim success As Boolean
-        Dim dlfname As String = ""
+        Dim downloadUrl As String = ""
         Dim zFileName As String = ""
         Dim tmp As Boolean = True
 
@@ -46,14 +46,14 @@ Public Class ChromeDriverUpdate
         ' storage, which has only a win32 build. From 115 on, the OS bitness picks the win64 or
         ' win32 package.
         If tmp = (toMajor(ChromeVer) < 115) Then
-            dlfname = Replace("https://chromedriver.storage.googleapis.com/{version}/chromedriver_win32.zip", "{version}", ChromeVer)
+            downloadUrl = Replace("https://chromedriver.storage.googleapis.com/{version}/chromedriver_win32.zip", "{version}", ChromeVer)
         ElseIf tmp = is64BitOS() Then
-            dlfname = Replace("https://storage.googleapis.com/chrome-for-testing-public/{version}/win64/chromedriver-win64.zip", "{version}", ChromeVer)
+            downloadUrl = Replace("https://storage.googleapis.com/chrome-for-testing-public/{version}/win64/chromedriver-win64.zip", "{version}", ChromeVer)
         Else
-            dlfname = Replace("https://edgedl.me.gvt1.com/edgedl/chrome/chrome-for-testing/{version}/win32/chromedriver-win32.zip", "{version}", ChromeVer)
+            downloadUrl = Replace("https://edgedl.me.gvt1.com/edgedl/chrome/chrome-for-testing/{version}/win32/chromedriver-win32.zip", "{version}", ChromeVer)
         End If
 
-        Dim pos As Integer = dlfname.LastIndexOf("/chromedriver")
+        Dim pos As Integer = downloadUrl.LastIndexOf("/chromedriver")
         If pos < 0 Then
             Return False
         End If
@@ -61,10 +61,10 @@ Public Class ChromeDriverUpdate
         Try
             ' This is the last path segment, e.g. "chromedriver-win64.zip", saved in the current
             ' directory.
-            zFileName = dlfname.Substring(pos + 1)
+            zFileName = downloadUrl.Substring(pos + 1)
 
             Using client As New WebClient
-                client.DownloadFile(dlfname, zFileName)
+                client.DownloadFile(downloadUrl, zFileName)
             End Using
 
             Using za = ZipFile.OpenRead(zFileName)
@@ -124,17 +124,17 @@ Public Class ChromeDriverUpdate
     End Function
 
     Private Function getChromeVersion() As String
-        Dim wwowStr As String = String.Empty
+        Dim wowNodeStr As String = String.Empty
         If Environment.Is64BitOperatingSystem Then
-            wwowStr = "Wow6432Node\"    'x86
+            wowNodeStr = "Wow6432Node\"    'x86
         End If
         Dim chromeKey As Microsoft.Win32.RegistryKey
         ' The search order is 32-bit view on 64-bit Windows (HKLM then HKCU), then the plain path
         ' (HKLM then HKCU).
-        chromeKey = Registry.LocalMachine.OpenSubKey("Software\" & wwowStr & "Google\Update\Clients")
+        chromeKey = Registry.LocalMachine.OpenSubKey("Software\" & wowNodeStr & "Google\Update\Clients")
 
         If chromeKey Is Nothing Then
-            chromeKey = Registry.CurrentUser.OpenSubKey("Software\" & wwowStr & "Google\Update\Clients")
+            chromeKey = Registry.CurrentUser.OpenSubKey("Software\" & wowNodeStr & "Google\Update\Clients")
         End If
         If chromeKey Is Nothing Then
             chromeKey = Registry.LocalMachine.OpenSubKey("Software\Google\Update\Clients")
@@ -187,7 +187,7 @@ Public Class ChromeDriverUpdate
 
 
     Private Function runCmd(ByVal chromeDriverPath As String, ByVal strcmd As String) As String
-        Dim p As New Process(), retstr As String, da As String()
+        Dim p As New Process(), retstr As String, words As String()
 
         With p.StartInfo
             .FileName = chromeDriverPath
@@ -203,10 +203,10 @@ Public Class ChromeDriverUpdate
         p.WaitForExit()
         p.Close()
 
-        da = retstr.Split(" ")
+        words = retstr.Split(" ")
         ' This returns the second space-separated word, e.g. "ChromeDriver 114.0.5735.90 (...)"
         ' gives "114.0.5735.90".
-        Return da(1)
+        Return words(1)
 
     End Function
 

@@ -37,16 +37,16 @@ Module CommonModule
         End If
 
         ' カンマを除去
-        Dim excludheKanmaStr As String = trimStr.Replace(",", "")
+        Dim excludeKanmaStr As String = trimStr.Replace(",", "")
         ' 空白の場合そのまま返す
-        If excludheKanmaStr = "" Then
-            Return excludheKanmaStr
+        If excludeKanmaStr = "" Then
+            Return excludeKanmaStr
         End If
 
         ' 変換前の文字列の不正文字を除去する
-        excludheKanmaStr = removeIllegalChar(excludheKanmaStr)
+        excludeKanmaStr = removeIllegalChar(excludeKanmaStr)
         ' 空白の場合は空白を返す
-        If excludheKanmaStr.Length = 0 Then
+        If excludeKanmaStr.Length = 0 Then
             ' Reached when only signs and dots remain, e.g. "-." or "--".
             Return ""
         End If
@@ -55,13 +55,13 @@ Module CommonModule
         ' current culture.
         Try
             ' カンマを除く書式を適用（小数表示）
-            excludheKanmaStr = CDec(excludheKanmaStr).ToString(digit)
+            excludeKanmaStr = CDec(excludeKanmaStr).ToString(digit)
         Catch
             ' Unparseable or out-of-range text yields "".
-            excludheKanmaStr = ""
+            excludeKanmaStr = ""
         End Try
 
-        Return excludheKanmaStr
+        Return excludeKanmaStr
 
     End Function
 
@@ -194,26 +194,26 @@ Module CommonModule
         End If
 
         ' カンマを除去
-        Dim excludheKanmaStr As String = trimStr.Replace(",", "")
+        Dim excludeKanmaStr As String = trimStr.Replace(",", "")
         ' 空白の場合そのまま返す
-        If excludheKanmaStr = "" Then
-            Return excludheKanmaStr
+        If excludeKanmaStr = "" Then
+            Return excludeKanmaStr
         End If
 
         ' CLng rounds a fraction to the nearest even whole number, e.g. "2.5" gives "2", before N0
         ' adds grouping.
         Try
             ' カンマを除く書式を適用
-            excludheKanmaStr = CLng(excludheKanmaStr).ToString("N0")
+            excludeKanmaStr = CLng(excludeKanmaStr).ToString("N0")
         Catch
             ' When parsing fails, the comma-stripped text is returned unformatted, e.g. "1,2a"
             ' gives "12a".
-            If excludheKanmaStr.Length = 0 Then
-                excludheKanmaStr = ""
+            If excludeKanmaStr.Length = 0 Then
+                excludeKanmaStr = ""
             End If
         End Try
 
-        Return excludheKanmaStr
+        Return excludeKanmaStr
 
     End Function
 

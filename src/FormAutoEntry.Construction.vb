@@ -42,7 +42,7 @@ Partial Public Class FormAutoEntry
     Private HighLowEntryTimer As New System.Windows.Forms.Timer
 
     Private IsHighLowStart As Boolean = False                       ' 自動取引稼働確認フラグ
-    Private IsPramReset As Boolean = False
+    Private IsParamReset As Boolean = False
 
     'Windows フォーム デザイナで必要です。
 

@@ -87,7 +87,7 @@ Partial Public Class FormAutoEntry
 
         ' The flag is set before Application.Exit so that code run while the forms close already
         ' sees that a reset took place.
-        IsPramReset = True
+        IsParamReset = True
         ' The tool shuts down instead of refreshing controls. With the config file gone, the next
         ' start has no saved parameters to load.
         Application.Exit()
@@ -218,11 +218,10 @@ Partial Public Class FormAutoEntry
     Private Sub createDgvAutoEntryInfo()
         Dim rowInfo As DataGridViewRow = Nothing
         Dim iRowIndex As Integer
-        Dim iColumnIndex As Integer
+        Dim iRowCount As Integer
 
-        ' The loop runs 0 To 10000 inclusive and adds 10001 rows. The counter counts rows, not
-        ' columns.
-        For iColumnIndex = 0 To 10000 Step 1
+        ' The loop runs 0 To 10000 inclusive and adds 10001 rows.
+        For iRowCount = 0 To 10000 Step 1
             iRowIndex = dgvAutoEntryInfo.Rows.Add()
 
             ' Each row writes cells 0 to 15, so the grid must have at least 16 columns or the cell
@@ -269,14 +268,14 @@ Partial Public Class FormAutoEntry
             rowInfo.Cells(12).Value = "22:00:09"
 
             '稼働時間
-            rowInfo.Cells(OpeHoursTEndColumNo).Value = "1234567890"
+            rowInfo.Cells(13).Value = "1234567890"
 
             '勝ちor負け
             rowInfo.Cells(14).Value = "9999999999"
 
             '備考
             rowInfo.Cells(15).Value = "通貨選択エラー（共通）"
-        Next iColumnIndex
+        Next iRowCount
 
     End Sub
 #End Region '取引履歴関連

@@ -851,7 +851,7 @@ Partial Class FormAutoEntry
         Me.lTimeSymbol32.Location = New System.Drawing.Point(482, 20)
         Me.lTimeSymbol32.Name = "lTimeSymbol32"
         Me.lTimeSymbol32.Size = New System.Drawing.Size(100, 30)
-        Me.lTimeSymbol32.TabIndex = OpeHoursTEndColumNo
+        Me.lTimeSymbol32.TabIndex = 13
         Me.lTimeSymbol32.Text = "通貨"
 
     End Sub

@@ -65,7 +65,7 @@ Partial Class FormAutoEntry
         Me.tabPageAutoEntryExe.Controls.Add(Me.pProcessStatus)
         Me.tabPageAutoEntryExe.Controls.Add(Me.lProcessStatus)
         Me.tabPageAutoEntryExe.Controls.Add(Me.lAccountKind)
-        Me.tabPageAutoEntryExe.Location = New System.Drawing.Point(4, OpeHoursEndTimeRowNo)
+        Me.tabPageAutoEntryExe.Location = New System.Drawing.Point(4, 23)
         Me.tabPageAutoEntryExe.Name = "tabPageAutoEntryExe"
         Me.tabPageAutoEntryExe.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPageAutoEntryExe.Size = New System.Drawing.Size(971, 634)
@@ -318,7 +318,7 @@ Partial Class FormAutoEntry
         Me.lLoseCount.ForeColor = System.Drawing.Color.White
         Me.lLoseCount.Location = New System.Drawing.Point(694, 115)
         Me.lLoseCount.Name = "lLoseCount"
-        Me.lLoseCount.Size = New System.Drawing.Size(70, OpeHoursEndTimeRowNo)
+        Me.lLoseCount.Size = New System.Drawing.Size(70, 23)
         Me.lLoseCount.TabIndex = 58
         Me.lLoseCount.Text = "0 敗"
         Me.lLoseCount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -330,7 +330,7 @@ Partial Class FormAutoEntry
         Me.lWinCount.ForeColor = System.Drawing.Color.White
         Me.lWinCount.Location = New System.Drawing.Point(694, 97)
         Me.lWinCount.Name = "lWinCount"
-        Me.lWinCount.Size = New System.Drawing.Size(70, OpeHoursEndTimeRowNo)
+        Me.lWinCount.Size = New System.Drawing.Size(70, 23)
         Me.lWinCount.TabIndex = 57
         Me.lWinCount.Text = "0 戦"
         Me.lWinCount.TextAlign = System.Drawing.ContentAlignment.MiddleRight

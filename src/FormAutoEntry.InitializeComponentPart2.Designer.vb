@@ -273,7 +273,7 @@ Partial Public Class FormAutoEntry
         Me.tabPageBaseSetting.Controls.Add(Me.lBaseSetting)
         Me.tabPageBaseSetting.Controls.Add(Me.lMqlFolder)
         Me.tabPageBaseSetting.Font = New System.Drawing.Font("UD デジタル 教科書体 NK-R", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.tabPageBaseSetting.Location = New System.Drawing.Point(4, OpeHoursEndTimeRowNo)
+        Me.tabPageBaseSetting.Location = New System.Drawing.Point(4, 23)
         Me.tabPageBaseSetting.Name = "tabPageBaseSetting"
         Me.tabPageBaseSetting.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPageBaseSetting.Size = New System.Drawing.Size(971, 634)

@@ -130,7 +130,7 @@ Partial Public Class FormAutoEntry
         Me.lRetryTime.Location = New System.Drawing.Point(20, 390)
         Me.lRetryTime.Name = "lRetryTime"
         Me.lRetryTime.Size = New System.Drawing.Size(280, 30)
-        Me.lRetryTime.TabIndex = OpeHoursTEndColumNo
+        Me.lRetryTime.TabIndex = 13
         Me.lRetryTime.Text = "リトライ：約定拒否判断時間（ms） 基本：500ms"
         Me.lRetryTime.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -415,7 +415,7 @@ Partial Public Class FormAutoEntry
         Me.tabPageEntryInfo.Controls.Add(Me.lSymbol16)
         Me.tabPageEntryInfo.Controls.Add(Me.cmbETime_AUDJPY)
         Me.tabPageEntryInfo.Controls.Add(Me.lSymbol_AUDUSD)
-        Me.tabPageEntryInfo.Location = New System.Drawing.Point(4, OpeHoursEndTimeRowNo)
+        Me.tabPageEntryInfo.Location = New System.Drawing.Point(4, 23)
         Me.tabPageEntryInfo.Name = "tabPageEntryInfo"
         Me.tabPageEntryInfo.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPageEntryInfo.Size = New System.Drawing.Size(971, 634)

@@ -249,7 +249,7 @@ Partial Public Class FormAutoEntry
         Me.cmbSpread_BTCJPY.Location = New System.Drawing.Point(712, 86)
         Me.cmbSpread_BTCJPY.Name = "cmbSpread_BTCJPY"
         Me.cmbSpread_BTCJPY.Size = New System.Drawing.Size(114, 22)
-        Me.cmbSpread_BTCJPY.TabIndex = OpeHoursEndTimeRowNo
+        Me.cmbSpread_BTCJPY.TabIndex = 23
         '
         'cmbEntryDir_BTCJPY
         '
@@ -500,7 +500,7 @@ Partial Public Class FormAutoEntry
         Me.tabPageHourSetting.Controls.Add(Me.lSpecifyDay)
         Me.tabPageHourSetting.Controls.Add(Me.lTimeSpecification)
         Me.tabPageHourSetting.Controls.Add(Me.dgvOperatingHours)
-        Me.tabPageHourSetting.Location = New System.Drawing.Point(4, OpeHoursEndTimeRowNo)
+        Me.tabPageHourSetting.Location = New System.Drawing.Point(4, 23)
         Me.tabPageHourSetting.Name = "tabPageHourSetting"
         Me.tabPageHourSetting.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPageHourSetting.Size = New System.Drawing.Size(971, 634)

@@ -459,7 +459,7 @@ Partial Public Class FormAutoEntry
         Me.tabPageHourSetting_Unit.Controls.Add(Me.lTimeSymbol32)                       'Symbol
         Me.tabPageHourSetting_Unit.Controls.Add(Me.lTimeSymbol_AUDJPY)                  'AUDJPY
         Me.tabPageHourSetting_Unit.Controls.Add(Me.lTimeSymbol16)                       'Symbol
-        Me.tabPageHourSetting_Unit.Location = New System.Drawing.Point(4, OpeHoursEndTimeRowNo)
+        Me.tabPageHourSetting_Unit.Location = New System.Drawing.Point(4, 23)
         Me.tabPageHourSetting_Unit.Name = "tabPageHourSetting_Unit"
         Me.tabPageHourSetting_Unit.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPageHourSetting_Unit.Size = New System.Drawing.Size(971, 634)

@@ -78,7 +78,7 @@ Partial Public Class FormAutoEntry
     ''' <returns>エラー情報（チェクエラーが存在しない場合、戻り値は[""]となります。</returns>
     Private Function checkRequiredParam() As String
         'チェック対象項目を配列に格納する
-        Dim tbChkArary() As TextBox = {Me.tbHighlowUserId, _
+        Dim tbChkArray() As TextBox = {Me.tbHighlowUserId, _
                                         Me.tbHighlowPassword, _
                                         Me.tbEntryMoney, _
                                         Me.tbRetryCount, _
@@ -95,7 +95,7 @@ Partial Public Class FormAutoEntry
                                         }
 
         '空白の場合、エラーメッセージ表示用の項目名称を格納
-        Dim lbChkArary() As Label = {Me.lHighlowUserId, _
+        Dim lbChkArray() As Label = {Me.lHighlowUserId, _
                                         Me.lHighlowPassword, _
                                         Me.lEntryMoney, _
                                         Me.lRetryCount, _
@@ -113,9 +113,9 @@ Partial Public Class FormAutoEntry
         ' The two arrays are matched by index, so a box and its label must stay at the same
         ' position. Disabled boxes are never required.
         Dim errString As String = ""
-        For cnt As Integer = 0 To CInt(tbChkArary.Count() - 1)
-            If tbChkArary(cnt).Enabled And tbChkArary(cnt).Text = "" Then
-                errString = errString & "　・　" & lbChkArary(cnt).Text & vbCrLf
+        For cnt As Integer = 0 To CInt(tbChkArray.Count() - 1)
+            If tbChkArray(cnt).Enabled And tbChkArray(cnt).Text = "" Then
+                errString = errString & "　・　" & lbChkArray(cnt).Text & vbCrLf
             End If
         Next
 
@@ -130,7 +130,7 @@ Partial Public Class FormAutoEntry
     Private Function checkHourSettingUnit() As String
         Dim errStr_1 As String = ""
         Dim errStr_2 As String = ""
-        Const ColorNull = ""
+        Const EmptyTime = ""
 
         Dim opTimeArray() As String
         Dim HourAry As New Hashtable()
@@ -165,7 +165,7 @@ Partial Public Class FormAutoEntry
                 ' The second "_"-separated part of the name is the MQL4 symbol used as the key
                 ' into SymbolAry.
                 opTimeArray = Split(val_chk, "_")
-                If HourAry.Item(val_chk) = ColorNull Then
+                If HourAry.Item(val_chk) = EmptyTime Then
                     errStr_1 = errStr_1 & vbCrLf & "通貨：" & SymbolAry(opTimeArray(1)) & " の稼働時間[" & iColNum_Linked & "]番目"
                 Else
                     ' Both values are strings, so this is a text comparison. It orders times
@@ -324,11 +324,11 @@ Partial Public Class FormAutoEntry
                 ' Entries equal to "5-0-0" are skipped, and those combos keep their current
                 ' selection.
                 If dataValues(i) <> "5-0-0" Then
-                    Dim sceneValues As String() = Split(dataValues(i), "-")
-                    Me.CmbETimeAry(i).SelectedIndex = CInt(sceneValues(0))
-                    Me.CmbSpreadAry(i).SelectedIndex = CInt(sceneValues(1))
-                    Me.CmbEDirAry(i).SelectedIndex = CInt(sceneValues(2))
-                    sceneValues = Nothing
+                    Dim entryValues As String() = Split(dataValues(i), "-")
+                    Me.CmbETimeAry(i).SelectedIndex = CInt(entryValues(0))
+                    Me.CmbSpreadAry(i).SelectedIndex = CInt(entryValues(1))
+                    Me.CmbEDirAry(i).SelectedIndex = CInt(entryValues(2))
+                    entryValues = Nothing
                 End If
             Next
             dataValues = Nothing
@@ -353,9 +353,9 @@ Partial Public Class FormAutoEntry
                 ' Split of an empty line gives one empty element, so this test means no cells were
                 ' stored. Cells not listed are not reset to True and keep their current state.
                 If dataValues(0) <> "" Then
-                    Dim sceneValues As String() = Split(dataValues(i), "-")
-                    Me.dgvOperatingHours.Rows(CInt(sceneValues(0))).Cells(CInt(sceneValues(1))).Value = False
-                    sceneValues = Nothing
+                    Dim cellValues As String() = Split(dataValues(i), "-")
+                    Me.dgvOperatingHours.Rows(CInt(cellValues(0))).Cells(CInt(cellValues(1))).Value = False
+                    cellValues = Nothing
                 End If
             Next
             dataValues = Nothing

@@ -85,7 +85,7 @@ Partial Public Class FormAutoEntry
 
         'パラメーターデータをiniファイルに出力 
         '※ツールリセット時は出力しない
-        If IsPramReset = False Then
+        If IsParamReset = False Then
             ' Parameters are skipped after a reset, but trade results below are always written. A
             ' failed write is only reported, and closing goes on.
             If writeAutoEntryToolData(getWriteParamData, ConfigFileName) = False Then
@@ -263,7 +263,7 @@ Partial Public Class FormAutoEntry
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub tbNumer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbJudgeMaxEntry.KeyPress, tbMT4EntryNum.KeyPress, tbAutoEntryRestart.KeyPress, tbParlayCount.KeyPress, tbMartinCount.KeyPress, tbGetHistoryTime.KeyPress, tbRetryTime.KeyPress, tbRetryCount.KeyPress, tbEntryStopMaxMoney.KeyPress, tbEntryStopMinMoney.KeyPress, tbEntryMoney.KeyPress
+    Private Sub tbNumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbJudgeMaxEntry.KeyPress, tbMT4EntryNum.KeyPress, tbAutoEntryRestart.KeyPress, tbParlayCount.KeyPress, tbMartinCount.KeyPress, tbGetHistoryTime.KeyPress, tbRetryTime.KeyPress, tbRetryCount.KeyPress, tbEntryStopMaxMoney.KeyPress, tbEntryStopMinMoney.KeyPress, tbEntryMoney.KeyPress
 
         Dim myTb As TextBox = CType(sender, TextBox)
 

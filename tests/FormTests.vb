@@ -178,8 +178,8 @@ Public Class FormTests
     Public Sub InputRules_NumericDecimalAndTimeBoxes()
         FormHost.Do(Sub(f)
                         Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c), dot As New KeyPressEventArgs("."c)
-                        CallPrivate(f, "tbNumer_KeyPress", f.tbEntryMoney, letter)
-                        CallPrivate(f, "tbNumer_KeyPress", f.tbEntryMoney, digit)
+                        CallPrivate(f, "tbNumber_KeyPress", f.tbEntryMoney, letter)
+                        CallPrivate(f, "tbNumber_KeyPress", f.tbEntryMoney, digit)
                         Assert.True(letter.Handled)
                         Assert.False(digit.Handled)
                         f.tbMartinMagnification.Text = "2"

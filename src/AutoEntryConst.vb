@@ -32,7 +32,7 @@ Module AutoEntryConst
 
 
     'エントリー時間設定データ配列
-    Public RowEntryTimeDataArray(,) As String = New String(TransView_Payout - 1, 1) {{"0", "15秒-Turbo"}, {"1", "30秒-Turbo"}, {"2", "1分-Turbo"}, {"3", "3分-Turbo"}, {"4", "5分-Turbo"}, {"5", "5分"}, {"6", "10分"}, {"7", "15分"}, {"8", "1時間"}, {"9", "1日"}}
+    Public RowEntryTimeDataArray(,) As String = New String(EntryTime_01D, 1) {{"0", "15秒-Turbo"}, {"1", "30秒-Turbo"}, {"2", "1分-Turbo"}, {"3", "3分-Turbo"}, {"4", "5分-Turbo"}, {"5", "5分"}, {"6", "10分"}, {"7", "15分"}, {"8", "1時間"}, {"9", "1日"}}
     'スプレッド設定データ配列
     'ONの場合には、買い:約定レート+Spread 売り:約定レート-SpreadでMT4約定レートを求めて、ジャッジする。
     Public RowSpreadDataArray(,) As String = New String(1, 1) {{"0", "なし"}, {"1", "あり"}}
@@ -68,10 +68,7 @@ Module AutoEntryConst
     Public Const EntrySignKind_HIGH As Integer = 1
     Public Const EntrySignKind_LOW As Integer = 2
     Public Const EntrySignKind_NONE As Integer = 3
-    ''' <summary>
-    ''' The value 0 is the same as EntrySignKind_ALL.
-    ''' </summary>
-    Public Const DEFAULT_ENTRY_DIR As Integer = 0 'なし
+    Public Const DEFAULT_ENTRY_DIR As Integer = EntrySignKind_ALL
     'マーチン時のEntryKind
     Public Const MARTIN_KIND_NEXT As Integer = 0
     Public Const MARTIN_KIND_NEXTSIGN_ONE As Integer = 1
@@ -87,10 +84,7 @@ Module AutoEntryConst
     Public Const LINE_SEND_CONTENT_Simple As Integer = 1
     Public Const LINE_SEND_CONTENT_Detail As Integer = 2
     Public Const LINE_SEND_CONTENT_ReStart As Integer = 3
-    ''' <summary>
-    ''' The value 0 is LINE_SEND_CONTENT_None.
-    ''' </summary>
-    Public Const DEFAULT_LINE_SEND_CONTENT As Integer = 0
+    Public Const DEFAULT_LINE_SEND_CONTENT As Integer = LINE_SEND_CONTENT_None
     'LINE通知内容（RowLineNotifyDataArrayの行）
     Public Enum ENUM_LINENOTIFY
         NONE = LINE_SEND_CONTENT_None

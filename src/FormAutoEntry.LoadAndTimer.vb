@@ -115,14 +115,13 @@ Partial Public Class FormAutoEntry
         ' 「Selenium」を使用して、　Chrome ブラウザの操作を行う
         strRet = HighLowOpe.HighLowMonitorExe()
 
-        ' These are exact string matches and must equal what HighLowMonitorExe returns, character
-        ' for character. A changed literal would fall through to the error branch.
-        If strRet = "正常終了" Then
+        ' HighLowMonitorExe returns these same constants. Any other non-empty text is an error.
+        If strRet = SUCCESS_END Then
             '*** 戻り値が正常終了なら、自動エントリーを終了する
             endAutoEntry()
             Exit Sub
 
-        ElseIf strRet = "定期再起動" Then
+        ElseIf strRet = RESTART_END Then
             ' *** 　取引終了月曜から金曜（週日）朝、Chromeの取引タブがタイムアウトする。
             ' *** 　戻り値が「定期再起動」なら「Selenium」を終了、再度起動する
 

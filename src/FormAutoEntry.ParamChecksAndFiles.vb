@@ -24,7 +24,7 @@ Partial Public Class FormAutoEntry
         cmbLineNotify.ValueMember = CMB_COL_VALUE
         ' The array must have at least one row, or selecting index 0 throws. Column 0 of each row
         ' is the value and column 1 is the display text.
-        cmbLineNotify.SelectedIndex = 0
+        cmbLineNotify.SelectedIndex = DEFAULT_LINE_SEND_CONTENT
 
     End Sub
 
@@ -254,8 +254,8 @@ Partial Public Class FormAutoEntry
 
         'エントリーする時間帯（時間）
         Dim isChecked As Boolean
-        For rCnt As Integer = 0 To OpeHoursEndTimeRowNo
-            For cCnt As Integer = 1 To OpeHoursTEndColumNo
+        For rCnt As Integer = OpeHoursStartTimeNo To OpeHoursEndTimeRowNo
+            For cCnt As Integer = OpeHoursTAllColumNo To OpeHoursTEndColumNo
                 ' Only unchecked cells are written, as "row-column". An empty line means every
                 ' cell in the range was checked.
                 isChecked = CBool(dgvOperatingHours.Rows.Item(rCnt).Cells(cCnt).Value)
@@ -335,8 +335,8 @@ Partial Public Class FormAutoEntry
 
             dataValues = Split(dataValueAll(4), ",")
             For i = 0 To dataValues.Length - 1
-                ' A stored value of 32 is skipped, leaving that priority combo unchanged.
-                If CDbl(dataValues(i)) <> 32 Then
+                ' A stored DEFAULT_ENTRY_PRIORITY_INDEX is skipped, leaving that priority combo unchanged.
+                If CDbl(dataValues(i)) <> DEFAULT_ENTRY_PRIORITY_INDEX Then
                     Me.CmbEPriorityAry(i).SelectedIndex = CInt(dataValues(i))
                 End If
             Next
@@ -392,18 +392,18 @@ Partial Public Class FormAutoEntry
         Dim rCnt, cCnt As Integer
         ' Columns 0 to 15 are exported. The header row is written first, and the import skips it
         ' by starting at row 1.
-        For cCnt = 0 To 15
+        For cCnt = TransView_No To TransView_TransInfo
             info.Append(Me.dgvAutoEntryInfo.Columns(cCnt).HeaderText.Trim & ",")
         Next
         info.Append(vbLf)
 
         For rCnt = 0 To Me.dgvAutoEntryInfo.RowCount - 1
-            For cCnt = 0 To 15
+            For cCnt = TransView_No To TransView_TransInfo
                 ' A cell whose value is Nothing also compares equal to "" and is written as an
                 ' empty field.
                 If Me.dgvAutoEntryInfo.Rows.Item(rCnt).Cells(cCnt).Value = "" Then
                     info.Append(",")
-                ElseIf cCnt = 9 Or cCnt = 10 Then
+                ElseIf cCnt = TransView_EntryMoney Or cCnt = TransView_Payout Then
                     ' Amount columns 9 and 10 have their commas removed so they do not split into
                     ' extra fields, and their "\" prefix so the import sees a number.
                     info.Append(Me.dgvAutoEntryInfo.Rows.Item(rCnt).Cells(cCnt).Value.Replace(",", "").Replace("\", "") & ",")
@@ -435,9 +435,9 @@ Partial Public Class FormAutoEntry
                 Dim cnvData() As String = Split(allData(i), ",")
                 ' A row with 16 or more fields is filled in. Shorter rows are still added, with
                 ' empty cells.
-                If cnvData.Length > 15 Then
-                    For j = 0 To 15
-                        If j = 9 Or j = 10 Then
+                If cnvData.Length > TransView_TransInfo Then
+                    For j = TransView_No To TransView_TransInfo
+                        If j = TransView_EntryMoney Or j = TransView_Payout Then
                             If IsNumeric(cnvData(j)) Then
                                 ' Numeric amounts are given the "\" prefix and comma formatting
                                 ' again, reversing the comma stripping done on export.

@@ -191,7 +191,7 @@ Partial Public Class FormAutoEntry
     Private Sub cmbLineNotifyContent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLineNotifyContent.SelectedIndexChanged
 
         ' Index 0 disables token entry, and any other index enables it.
-        If cmbLineNotifyContent.SelectedIndex = 0 Then
+        If cmbLineNotifyContent.SelectedIndex = ENUM_LINENOTIFY.NONE Then
             tbLineNotifyToken.Enabled = False
         Else
             tbLineNotifyToken.Enabled = True
@@ -215,7 +215,7 @@ Partial Public Class FormAutoEntry
 
         'チェックボックステスト
         Dim checkFlg As Boolean
-        If e.ColumnIndex <> 1 Then
+        If e.ColumnIndex <> OpeHoursTAllColumNo Then
             ' An unset cell value converts to False, so it is shown gray.
             checkFlg = dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
 
@@ -235,7 +235,7 @@ Partial Public Class FormAutoEntry
             ' for columns 2..OpeHoursTEndColumNo, and that call recolors each cell gray or
             ' default.
             Dim checkflg2 As Boolean = dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            For i As Integer = 2 To OpeHoursTEndColumNo
+            For i As Integer = OpeHoursTStartColumNo To OpeHoursTEndColumNo
                 dgv.Rows(e.RowIndex).Cells(i).Value = checkflg2
             Next
         End If
@@ -589,7 +589,7 @@ Partial Public Class FormAutoEntry
         Dim maxRow As Integer
         ' Rows run 0..OpeHoursEndTimeRowNo inclusive, so row index equals the hour. Row 9 is
         ' labeled "9:00" without padding.
-        For i = 0 To OpeHoursEndTimeRowNo
+        For i = OpeHoursStartTimeNo To OpeHoursEndTimeRowNo
 
             maxRow = dgvOperatingHours.Rows.Add()
             row = dgvOperatingHours.Rows(maxRow)
@@ -597,7 +597,7 @@ Partial Public Class FormAutoEntry
             row.Cells(0).Value = maxRow.ToString & ":00"
 
             'チェックマークをまとめて true にする
-            For CheckColumIndex = 1 To OpeHoursTEndColumNo
+            For CheckColumIndex = OpeHoursTAllColumNo To OpeHoursTEndColumNo
 
                 ' Every day column starts checked, so every hour starts enabled.
                 row.Cells(CheckColumIndex).Value = True
@@ -724,8 +724,8 @@ Partial Public Class FormAutoEntry
 
         ' Parlay starts at index 1, so its list leaves out the first row of
         ' RowNextTimingDataArray. Its default is that array's second row.
-        createCmbNextTiming(cmbMartinTiming, 0)
-        createCmbNextTiming(cmbParlayTiming, 1)
+        createCmbNextTiming(cmbMartinTiming, MARTIN_KIND_NEXT)
+        createCmbNextTiming(cmbParlayTiming, PARLEY_KIND_NEXTSIGN_ONE)
         createCmbLineNotify(cmbLineNotifyContent)
 
     End Sub
@@ -757,7 +757,7 @@ Partial Public Class FormAutoEntry
         cmbEntryTime.ValueMember = CMB_COL_VALUE
 
         ' Needs at least six rows in RowEntryTimeDataArray, or setting the index throws.
-        cmbEntryTime.SelectedIndex = 5
+        cmbEntryTime.SelectedIndex = DEFAULT_ENTRY_TIME
 
     End Sub
 
@@ -786,7 +786,7 @@ Partial Public Class FormAutoEntry
         cmbEntryDir.DisplayMember = CMB_COL_NAME
         cmbEntryDir.ValueMember = CMB_COL_VALUE
 
-        cmbEntryDir.SelectedIndex = 0
+        cmbEntryDir.SelectedIndex = DEFAULT_ENTRY_DIR
 
     End Sub
 
@@ -818,7 +818,7 @@ Partial Public Class FormAutoEntry
         ' The "指定なし" row sits one past the last symbol index. With 10 symbols, values 0-9 are
         ' symbols and 10 is this row, which is also the default below.
         myDr.Item(CMB_COL_VALUE) = AutoEntryConst.CnvMT4_Symbol.Length
-        myDr.Item(CMB_COL_NAME) = "指定なし"
+        myDr.Item(CMB_COL_NAME) = DEFAULT_ENTRY_PRIORITY_STR
         myDt.Rows.Add(myDr)
 
         cmbEPriority.DataSource = myDt
@@ -854,7 +854,7 @@ Partial Public Class FormAutoEntry
         cmbSpread.DisplayMember = CMB_COL_NAME
         cmbSpread.ValueMember = CMB_COL_VALUE
 
-        cmbSpread.SelectedIndex = 0
+        cmbSpread.SelectedIndex = DEFAULT_SPREAD
 
     End Sub
 
@@ -883,7 +883,7 @@ Partial Public Class FormAutoEntry
         cmbNextTiming.DisplayMember = CMB_COL_NAME
         cmbNextTiming.ValueMember = CMB_COL_VALUE
 
-        cmbNextTiming.SelectedIndex = 0
+        cmbNextTiming.SelectedIndex = DEFAULT_NEXTTIMING
 
     End Sub
 

@@ -366,12 +366,11 @@ Partial Public Class FormAutoEntry
     Const ToolVersion As String = "1.00"
 
     'セキュリティプロトコルの設定
-    Const Tls11 As NET.SecurityProtocolType = 768
+    Const Tls11 As NET.SecurityProtocolType = NET.SecurityProtocolType.Tls11
     ''' <summary>
-    ''' Tls12 is 3072 and Tls11 above is 768, the numeric values of SecurityProtocolType.Tls12 and
-    ''' Tls11. They are bit flags, so Tls11 Or Tls12 gives 3840 and enables both at once.
+    ''' SecurityProtocolType values are bit flags, so Tls11 Or Tls12 enables both at once.
     ''' </summary>
-    Const Tls12 As NET.SecurityProtocolType = 3072
+    Const Tls12 As NET.SecurityProtocolType = NET.SecurityProtocolType.Tls12
 
     '運用時間設定_行定数定義
     Const OpeHoursStartTimeNo = &H0

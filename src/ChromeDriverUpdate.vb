@@ -40,14 +40,12 @@ Public Class ChromeDriverUpdate
         Dim success As Boolean
         Dim downloadUrl As String = ""
         Dim zFileName As String = ""
-        Dim tmp As Boolean = True
 
-        ' tmp is True, so each branch tests its condition for True. Majors below 115 use the old
-        ' storage, which has only a win32 build. From 115 on, the OS bitness picks the win64 or
-        ' win32 package.
-        If tmp = (toMajor(ChromeVer) < 115) Then
+        ' Majors below 115 use the old storage, which has only a win32 build. From 115 on, the OS
+        ' bitness picks the win64 or win32 package.
+        If toMajor(ChromeVer) < 115 Then
             downloadUrl = Replace("https://chromedriver.storage.googleapis.com/{version}/chromedriver_win32.zip", "{version}", ChromeVer)
-        ElseIf tmp = is64BitOS() Then
+        ElseIf is64BitOS() Then
             downloadUrl = Replace("https://storage.googleapis.com/chrome-for-testing-public/{version}/win64/chromedriver-win64.zip", "{version}", ChromeVer)
         Else
             downloadUrl = Replace("https://edgedl.me.gvt1.com/edgedl/chrome/chrome-for-testing/{version}/win32/chromedriver-win32.zip", "{version}", ChromeVer)
@@ -170,7 +168,7 @@ Public Class ChromeDriverUpdate
             processor_architecture = wsh.Environment("Process").Item("PROCESSOR_ARCHITEW6432")
         End If
 
-        Return If(InStr(processor_architecture, "64"), True, False)
+        Return InStr(processor_architecture, "64") > 0
 
     End Function
 

@@ -113,7 +113,7 @@ Partial Public Class FormAutoEntry
         ' The two arrays are matched by index, so a box and its label must stay at the same
         ' position. Disabled boxes are never required.
         Dim errString As String = ""
-        For cnt As Integer = 0 To CInt(tbChkArray.Count() - 1)
+        For cnt As Integer = 0 To tbChkArray.Count() - 1
             If tbChkArray(cnt).Enabled And tbChkArray(cnt).Text = "" Then
                 errString = errString & "　・　" & lbChkArray(cnt).Text & vbCrLf
             End If
@@ -386,8 +386,6 @@ Partial Public Class FormAutoEntry
 #Region "取引情報処理"
 
     Private Function exportTransInfoData() As String
-        Dim transInfoData As String = ""
-
         Dim info As New System.Text.StringBuilder
         Dim rCnt, cCnt As Integer
         ' Columns 0 to 15 are exported. The header row is written first, and the import skips it
@@ -414,9 +412,7 @@ Partial Public Class FormAutoEntry
             info.Append(vbLf)
         Next
         ' This removes the trailing comma from every line.
-        transInfoData = info.ToString.Replace("," & vbLf, vbLf)
-
-        Return transInfoData
+        Return info.ToString.Replace("," & vbLf, vbLf)
 
     End Function
 

@@ -265,8 +265,6 @@ Partial Public Class FormAutoEntry
     ''' <remarks></remarks>
     Private Sub tbNumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbJudgeMaxEntry.KeyPress, tbMT4EntryNum.KeyPress, tbAutoEntryRestart.KeyPress, tbParlayCount.KeyPress, tbMartinCount.KeyPress, tbGetHistoryTime.KeyPress, tbRetryTime.KeyPress, tbRetryCount.KeyPress, tbEntryStopMaxMoney.KeyPress, tbEntryStopMinMoney.KeyPress, tbEntryMoney.KeyPress
 
-        Dim myTb As TextBox = CType(sender, TextBox)
-
         '制御文字はそのまま入力させる
         '（バックスペースキーなどが使えなくなるため）
         If Char.IsControl(e.KeyChar) Then

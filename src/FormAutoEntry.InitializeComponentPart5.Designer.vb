@@ -14,7 +14,7 @@ Partial Public Class FormAutoEntry
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' 画面情報の定義及び初期化（LEVEL5:構成要素の配置）
+    ''' 画面情報の定義及び初期化（構成要素の配置）
     ''' </summary>
     ''' <remarks></remarks>
     <System.Diagnostics.DebuggerStepThrough()>

@@ -433,7 +433,7 @@ Partial Public Class FormAutoEntry
     ''' <summary>HH:TTフォーマットに変換</summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    ''' <remarks>※Phase2で実装</remarks>
+    ''' <remarks></remarks>
     Private Sub tbTime_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Dim myTb As TextBox = CType(sender, TextBox)
